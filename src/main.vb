@@ -203,8 +203,8 @@ Public Class main
     End Sub
 
     Public Function loadDefaultSettings() As Boolean
+        Dim fileObject As StreamReader = Nothing
         Try
-            Dim fileObject As StreamReader
             ' The file holds seven lines in a fixed order, which must match defaultSetting. The
             ' four check boxes need the text "True" or "False". On any failure here, such as a
             ' missing file, bad text or a short file, the defaults are written and the load runs
@@ -221,6 +221,7 @@ Public Class main
             fileObject.Close()
             Settings.applyFontColor()
         Catch
+            If fileObject IsNot Nothing Then fileObject.Close()
             defaultSetting()
             loadDefaultSettings()
         End Try
