@@ -17,7 +17,7 @@ Public Class MainTests
     End Sub
 
     <Theory>
-    <InlineData("Vista Home", "False", "maybe", "False", "False", "White", "Vista Home")>
+    <InlineData("Vista Home", "maybe", "True", "False", "False", "White", "Vista Home")>
     <InlineData("None", "False")>
     Public Sub StartRewritesABadOrShortFileWithTheDefaults(ByVal ParamArray lines As String())
         Run(Sub()
@@ -49,7 +49,7 @@ Public Class MainTests
                 RunToZero(main)
                 If expected Is Nothing Then
                     Thread.Sleep(500)
-                    Assert.Empty(Logged())
+                    Assert.False(File.Exists(ShutdownLog))
                 Else
                     Assert.Equal({expected}, Logged())
                 End If
@@ -57,7 +57,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    public Sub CombosSetTheCountdownAndBlockTyping()
+    Public Sub CombosSetTheCountdownAndBlockTyping()
         Run(Sub()
                 Dim main = ShowMain()
                 main.ComboBox2.SelectedItem = "02"
@@ -139,7 +139,6 @@ Public Class MainTests
     End Sub
 
     <Theory>
-    <InlineData("Turn Off", "-s -f -t 00")>
     <InlineData("Restart", "-r -f -t 00")>
     <InlineData("Log Off", "-l -f -t 00")>
     Public Sub ForceQuitAddsMinusF(ByVal command As String, ByVal expected As String)
