@@ -62,7 +62,7 @@ Public Class MainTests
                 Dim main = ShowMain()
                 main.ComboBox2.SelectedItem = "02"
                 main.ComboBox1.SelectedItem = "10"
-                Assert.Equal("02:10:00", main.lbHr.Text & ":" & main.lbMin.Text & ":" & main.lbSec.Text)
+                Assert.Equal("02:10:00", Display(main))
                 For Each combo In {main.ComboBox1, main.ComboBox2}
                     Dim typed As New KeyPressEventArgs("7"c)
                     GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, {typed})
@@ -81,7 +81,7 @@ Public Class MainTests
                 Assert.True(main.cmdAbort.Enabled)
                 Assert.True(WaitFor(Function() main.lbSec.Text = "59"))
                 Assert.InRange((Date.Now - started).TotalSeconds, 0.8, 2.5)
-                Assert.Equal("00:04:59", main.lbHr.Text & ":" & main.lbMin.Text & ":" & main.lbSec.Text)
+                Assert.Equal("00:04:59", Display(main))
             End Sub)
     End Sub
 
@@ -110,7 +110,7 @@ Public Class MainTests
                 main.cmdAbort.PerformClick()
                 Assert.Equal(Not yes, main.Timer3.Enabled)
                 Assert.Equal(yes, main.cmdStart.Enabled And main.ComboBox1.Enabled And main.ComboBox2.Enabled)
-                If yes Then Assert.Equal("00:05:00", main.lbHr.Text & ":" & main.lbMin.Text & ":" & main.lbSec.Text)
+                If yes Then Assert.Equal("00:05:00", Display(main))
             End Sub)
     End Sub
 
@@ -134,7 +134,7 @@ Public Class MainTests
                 Dim main = ShowMain()
                 RunToZero(main)
                 Assert.Equal({"-s -t 00"}, Logged())
-                Assert.Equal("00:05:00", main.lbHr.Text & ":" & main.lbMin.Text & ":" & main.lbSec.Text)
+                Assert.Equal("00:05:00", Display(main))
             End Sub)
     End Sub
 

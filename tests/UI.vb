@@ -62,9 +62,14 @@ Module UI
         Assert.True(WaitFor(Function() Not main.Timer3.Enabled))
     End Sub
 
-    ''' <summary>The calls the stand-in logged, once the expected number has come.</summary>
-    Function Logged(Optional ByVal count As Integer = 1) As String()
-        WaitFor(Function() File.Exists(ShutdownLog) AndAlso File.ReadAllLines(ShutdownLog).Length >= count, 5)
+    ''' <summary>The calls the stand-in logged, once the first has come.</summary>
+    Function Logged() As String()
+        WaitFor(Function() File.Exists(ShutdownLog) AndAlso File.ReadAllLines(ShutdownLog).Length > 0, 5)
         Return If(File.Exists(ShutdownLog), File.ReadAllLines(ShutdownLog), New String() {})
+    End Function
+
+    ''' <summary>The countdown as the window shows it, hh:mm:ss.</summary>
+    Function Display(ByVal main As WindowsApplication.main) As String
+        Return main.lbHr.Text & ":" & main.lbMin.Text & ":" & main.lbSec.Text
     End Function
 End Module
