@@ -24,6 +24,7 @@ Public Class main
         cmdAbort.Enabled = False
         cmdStart.Focus()
         loadDefaultSettings()
+        Panel.BringToFront()
     End Sub
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
