@@ -208,8 +208,8 @@ Public Class main
         Try
             ' The file holds seven lines in a fixed order, which must match defaultSetting. The
             ' four check boxes need the text "True" or "False". On any failure here, such as a
-            ' missing file, bad text or a short file, the defaults are written and the load runs
-            ' again.
+            ' missing file, bad text or a short file, the defaults are written and, where they
+            ' could be, the load runs again.
             fileObject = File.OpenText("C:\iST.db")
             Settings.BGImage(fileObject.ReadLine())
             Settings.ckbStartUp.Checked = fileObject.ReadLine()
@@ -223,8 +223,7 @@ Public Class main
             Settings.applyFontColor()
         Catch
             If fileObject IsNot Nothing Then fileObject.Close()
-            defaultSetting()
-            loadDefaultSettings()
+            If defaultSetting() Then loadDefaultSettings()
         End Try
         If Settings.ckbCurrentTime.Checked = True Then
             currentTime.Visible = True
@@ -235,8 +234,12 @@ Public Class main
 
     Public Function defaultSetting() As Boolean
         Dim fileObject As StreamWriter
-        ' This overwrites any existing file. A failure to write is not caught here.
-        fileObject = File.CreateText("C:\iST.db")
+        ' This overwrites any existing file. Where it cannot be written, it returns False.
+        Try
+            fileObject = File.CreateText("C:\iST.db")
+        Catch
+            Return False
+        End Try
 
         ' The defaults are: background, start-up off, clock shown, tray off, force quit off, font
         ' colour, and background name.
@@ -248,6 +251,7 @@ Public Class main
         fileObject.WriteLine("White")
         fileObject.WriteLine("Vista Home")
         fileObject.Close()
+        Return True
     End Function
 
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click

@@ -27,6 +27,19 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub StartRunsWhenTheFileCannotBeWritten()
+        Run(Sub()
+                ' A folder of that name stands for a file the user may not create, as in a drive root.
+                Directory.CreateDirectory(SettingsFile)
+                Try
+                    Assert.True(ShowMain().Visible)
+                Finally
+                    Directory.Delete(SettingsFile)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClockShowsTheTimeOfDayUnlessTheSettingHidesIt()
         Run(Sub()
                 Dim main = ShowMain()
