@@ -13,11 +13,10 @@ Public Class main
         currentTime.Text = "Time: " & Format(TimeOfDay, "")
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Left = (Screen.PrimaryScreen.WorkingArea.Width - Me.Width) / 2
-        Dim topPosition As Integer = (Screen.PrimaryScreen.WorkingArea.Height - Me.Height) / 2
         ' The window is centred across, and sits 100 pixels above the vertical centre.
-        Me.Top = topPosition - 100
+        Me.Top = (Screen.PrimaryScreen.WorkingArea.Height - Me.Height) / 2 - 100
 
         Timer1.Start()
         RadioShutdown.Checked = True
@@ -66,7 +65,7 @@ Public Class main
         lbMin.Text = ComboBox1.Text()
     End Sub
 
-    Private Sub cmdStart_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
+    Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
         Timer3.Start()
         Timer2.Enabled = True
         cmdStart.Enabled = False
@@ -188,7 +187,7 @@ Public Class main
         End If
     End Sub
 
-    Private Sub systemTray_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles systemTray.MouseDoubleClick
+    Private Sub systemTray_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles systemTray.MouseDoubleClick
         If Me.Visible Then
             Me.Hide()
         Else
