@@ -43,7 +43,7 @@ Partial Class main
         Me.RdShutdown = New System.Windows.Forms.RadioButton
         Me.RdRestart = New System.Windows.Forms.RadioButton
         Me.RdStandby = New System.Windows.Forms.RadioButton
-        Me.RdSwich = New System.Windows.Forms.RadioButton
+        Me.RdSwitch = New System.Windows.Forms.RadioButton
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label5 = New System.Windows.Forms.Label
         Me.Panel = New System.Windows.Forms.Panel
@@ -268,17 +268,17 @@ Partial Class main
         Me.RdStandby.Text = "Stand By"
         Me.RdStandby.UseVisualStyleBackColor = True
         '
-        'RdSwich
+        'RdSwitch
         '
-        Me.RdSwich.AutoSize = True
-        Me.RdSwich.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
-        Me.RdSwich.Location = New System.Drawing.Point(27, 4)
-        Me.RdSwich.Name = "RdSwich"
-        Me.RdSwich.Size = New System.Drawing.Size(93, 17)
-        Me.RdSwich.TabIndex = 31
-        Me.RdSwich.TabStop = True
-        Me.RdSwich.Text = "Switch User"
-        Me.RdSwich.UseVisualStyleBackColor = True
+        Me.RdSwitch.AutoSize = True
+        Me.RdSwitch.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.RdSwitch.Location = New System.Drawing.Point(27, 4)
+        Me.RdSwitch.Name = "RdSwitch"
+        Me.RdSwitch.Size = New System.Drawing.Size(93, 17)
+        Me.RdSwitch.TabIndex = 31
+        Me.RdSwitch.TabStop = True
+        Me.RdSwitch.Text = "Switch User"
+        Me.RdSwitch.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -286,7 +286,7 @@ Partial Class main
         Me.Panel1.Controls.Add(Me.RdShutdown)
         Me.Panel1.Controls.Add(Me.RdRestart)
         Me.Panel1.Controls.Add(Me.RdStandby)
-        Me.Panel1.Controls.Add(Me.RdSwich)
+        Me.Panel1.Controls.Add(Me.RdSwitch)
         Me.Panel1.Location = New System.Drawing.Point(12, 86)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(459, 31)
@@ -624,7 +624,7 @@ Partial Class main
     Friend WithEvents RdShutdown As System.Windows.Forms.RadioButton
     Friend WithEvents RdRestart As System.Windows.Forms.RadioButton
     Friend WithEvents RdStandby As System.Windows.Forms.RadioButton
-    Friend WithEvents RdSwich As System.Windows.Forms.RadioButton
+    Friend WithEvents RdSwitch As System.Windows.Forms.RadioButton
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox

@@ -118,7 +118,7 @@ Public Class main
         command = RadioStandBy.Text
     End Sub
 
-    Private Sub RadioSwitch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioSwitch.CheckedChanged, RdSwich.CheckedChanged
+    Private Sub RadioSwitch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioSwitch.CheckedChanged, RdSwitch.CheckedChanged
         command = RadioSwitch.Text
     End Sub
 

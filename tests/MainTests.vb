@@ -52,7 +52,7 @@ Public Class MainTests
 
     <Theory>
     <InlineData("RadioRestart", "-r -t 00")>
-    <InlineData("RdSwich", "-l -t 00")>
+    <InlineData("RdSwitch", "-l -t 00")>
     <InlineData("PictureBox4", "-l -t 00")>
     <InlineData("PictureBox3", Nothing)>
     Public Sub ChosenActionRunsAtZero(ByVal chooser As String, ByVal expected As String)
